@@ -855,4 +855,428 @@ Partial Class Form1
         Me.ComboBox从机超时时间.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox从机超时时间.FormattingEnabled = True
     End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart4()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
+        Me.ComboBox从机超时时间.Items.AddRange(New Object() {resources.GetString("ComboBox从机超时时间.Items"), resources.GetString("ComboBox从机超时时间.Items1"), resources.GetString("ComboBox从机超时时间.Items2"), resources.GetString("ComboBox从机超时时间.Items3"), resources.GetString("ComboBox从机超时时间.Items4"), resources.GetString("ComboBox从机超时时间.Items5"), resources.GetString("ComboBox从机超时时间.Items6"), resources.GetString("ComboBox从机超时时间.Items7"), resources.GetString("ComboBox从机超时时间.Items8"), resources.GetString("ComboBox从机超时时间.Items9")})
+        resources.ApplyResources(Me.ComboBox从机超时时间, "ComboBox从机超时时间")
+        Me.ComboBox从机超时时间.Name = "ComboBox从机超时时间"
+        '
+        'CheckBox耳语
+        '
+        resources.ApplyResources(Me.CheckBox耳语, "CheckBox耳语")
+        Me.CheckBox耳语.Name = "CheckBox耳语"
+        Me.CheckBox耳语.UseVisualStyleBackColor = True
+        '
+        'Label14
+        '
+        resources.ApplyResources(Me.Label14, "Label14")
+        Me.Label14.Name = "Label14"
+        '
+        'CheckBox1750
+        '
+        resources.ApplyResources(Me.CheckBox1750, "CheckBox1750")
+        Me.CheckBox1750.Name = "CheckBox1750"
+        Me.CheckBox1750.UseVisualStyleBackColor = True
+        '
+        'ComboBox主机发码间隔
+        '
+        Me.ComboBox主机发码间隔.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox主机发码间隔.FormattingEnabled = True
+        Me.ComboBox主机发码间隔.Items.AddRange(New Object() {resources.GetString("ComboBox主机发码间隔.Items"), resources.GetString("ComboBox主机发码间隔.Items1"), resources.GetString("ComboBox主机发码间隔.Items2"), resources.GetString("ComboBox主机发码间隔.Items3"), resources.GetString("ComboBox主机发码间隔.Items4"), resources.GetString("ComboBox主机发码间隔.Items5"), resources.GetString("ComboBox主机发码间隔.Items6"), resources.GetString("ComboBox主机发码间隔.Items7"), resources.GetString("ComboBox主机发码间隔.Items8"), resources.GetString("ComboBox主机发码间隔.Items9")})
+        resources.ApplyResources(Me.ComboBox主机发码间隔, "ComboBox主机发码间隔")
+        Me.ComboBox主机发码间隔.Name = "ComboBox主机发码间隔"
+        '
+        'ComboBox尾音消除
+        '
+        Me.ComboBox尾音消除.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox尾音消除.FormattingEnabled = True
+        Me.ComboBox尾音消除.Items.AddRange(New Object() {resources.GetString("ComboBox尾音消除.Items"), resources.GetString("ComboBox尾音消除.Items1"), resources.GetString("ComboBox尾音消除.Items2")})
+        resources.ApplyResources(Me.ComboBox尾音消除, "ComboBox尾音消除")
+        Me.ComboBox尾音消除.Name = "ComboBox尾音消除"
+        '
+        'Label13
+        '
+        resources.ApplyResources(Me.Label13, "Label13")
+        Me.Label13.Name = "Label13"
+        '
+        'Label紧急呼叫开关
+        '
+        resources.ApplyResources(Me.Label紧急呼叫开关, "Label紧急呼叫开关")
+        Me.Label紧急呼叫开关.Name = "Label紧急呼叫开关"
+        '
+        'ComboBox紧急呼叫开关
+        '
+        Me.ComboBox紧急呼叫开关.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox紧急呼叫开关.FormattingEnabled = True
+        Me.ComboBox紧急呼叫开关.Items.AddRange(New Object() {resources.GetString("ComboBox紧急呼叫开关.Items"), resources.GetString("ComboBox紧急呼叫开关.Items1")})
+        resources.ApplyResources(Me.ComboBox紧急呼叫开关, "ComboBox紧急呼叫开关")
+        Me.ComboBox紧急呼叫开关.Name = "ComboBox紧急呼叫开关"
+        '
+        'Label尾音消除
+        '
+        resources.ApplyResources(Me.Label尾音消除, "Label尾音消除")
+        Me.Label尾音消除.Name = "Label尾音消除"
+        '
+        'ComboBox自动联系身份
+        '
+        Me.ComboBox自动联系身份.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox自动联系身份.FormattingEnabled = True
+        Me.ComboBox自动联系身份.Items.AddRange(New Object() {resources.GetString("ComboBox自动联系身份.Items"), resources.GetString("ComboBox自动联系身份.Items1")})
+        resources.ApplyResources(Me.ComboBox自动联系身份, "ComboBox自动联系身份")
+        Me.ComboBox自动联系身份.Name = "ComboBox自动联系身份"
+        '
+        'ComboBox扫描恢复
+        '
+        Me.ComboBox扫描恢复.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox扫描恢复.FormattingEnabled = True
+        Me.ComboBox扫描恢复.Items.AddRange(New Object() {resources.GetString("ComboBox扫描恢复.Items"), resources.GetString("ComboBox扫描恢复.Items1"), resources.GetString("ComboBox扫描恢复.Items2")})
+        resources.ApplyResources(Me.ComboBox扫描恢复, "ComboBox扫描恢复")
+        Me.ComboBox扫描恢复.Name = "ComboBox扫描恢复"
+        '
+        'Label12
+        '
+        resources.ApplyResources(Me.Label12, "Label12")
+        Me.Label12.Name = "Label12"
+        '
+        'CheckBox声控开关
+        '
+        resources.ApplyResources(Me.CheckBox声控开关, "CheckBox声控开关")
+        Me.CheckBox声控开关.Name = "CheckBox声控开关"
+        Me.CheckBox声控开关.UseVisualStyleBackColor = True
+        '
+        'CheckBox1
+        '
+        resources.ApplyResources(Me.CheckBox1, "CheckBox1")
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.UseVisualStyleBackColor = True
+        '
+        'TextBox15
+        '
+        resources.ApplyResources(Me.TextBox15, "TextBox15")
+        Me.TextBox15.Name = "TextBox15"
+        '
+        'Label109
+        '
+        resources.ApplyResources(Me.Label109, "Label109")
+        Me.Label109.Name = "Label109"
+        '
+        'TextBox16
+        '
+        resources.ApplyResources(Me.TextBox16, "TextBox16")
+        Me.TextBox16.Name = "TextBox16"
+        '
+        'Label110
+        '
+        resources.ApplyResources(Me.Label110, "Label110")
+        Me.Label110.Name = "Label110"
+        '
+        'TextBox17
+        '
+        resources.ApplyResources(Me.TextBox17, "TextBox17")
+        Me.TextBox17.Name = "TextBox17"
+        '
+        'Label111
+        '
+        resources.ApplyResources(Me.Label111, "Label111")
+        Me.Label111.Name = "Label111"
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox1.FormattingEnabled = True
+        Me.ComboBox1.Items.AddRange(New Object() {resources.GetString("ComboBox1.Items"), resources.GetString("ComboBox1.Items1")})
+        resources.ApplyResources(Me.ComboBox1, "ComboBox1")
+        Me.ComboBox1.Name = "ComboBox1"
+        '
+        'Label112
+        '
+        resources.ApplyResources(Me.Label112, "Label112")
+        Me.Label112.Name = "Label112"
+        '
+        'ComboBox6
+        '
+        Me.ComboBox6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox6.FormattingEnabled = True
+        Me.ComboBox6.Items.AddRange(New Object() {resources.GetString("ComboBox6.Items"), resources.GetString("ComboBox6.Items1")})
+        resources.ApplyResources(Me.ComboBox6, "ComboBox6")
+        Me.ComboBox6.Name = "ComboBox6"
+        '
+        'Label118
+        '
+        resources.ApplyResources(Me.Label118, "Label118")
+        Me.Label118.Name = "Label118"
+        '
+        'ComboBox3
+        '
+        Me.ComboBox3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox3.FormattingEnabled = True
+        Me.ComboBox3.Items.AddRange(New Object() {resources.GetString("ComboBox3.Items"), resources.GetString("ComboBox3.Items1")})
+        resources.ApplyResources(Me.ComboBox3, "ComboBox3")
+        Me.ComboBox3.Name = "ComboBox3"
+        '
+        'Label114
+        '
+        resources.ApplyResources(Me.Label114, "Label114")
+        Me.Label114.Name = "Label114"
+        '
+        'TextBox18
+        '
+        resources.ApplyResources(Me.TextBox18, "TextBox18")
+        Me.TextBox18.Name = "TextBox18"
+        '
+        'Label117
+        '
+        resources.ApplyResources(Me.Label117, "Label117")
+        Me.Label117.Name = "Label117"
+        '
+        'TextBoxCall2Dtmf
+        '
+        resources.ApplyResources(Me.TextBoxCall2Dtmf, "TextBoxCall2Dtmf")
+        Me.TextBoxCall2Dtmf.Name = "TextBoxCall2Dtmf"
+        '
+        'Label87
+        '
+        resources.ApplyResources(Me.Label87, "Label87")
+        Me.Label87.Name = "Label87"
+        '
+        'TextBoxCall1Dtmf
+        '
+        resources.ApplyResources(Me.TextBoxCall1Dtmf, "TextBoxCall1Dtmf")
+        Me.TextBoxCall1Dtmf.Name = "TextBoxCall1Dtmf"
+        '
+        'Label88
+        '
+        resources.ApplyResources(Me.Label88, "Label88")
+        Me.Label88.Name = "Label88"
+        '
+        'TabPage8
+        '
+        Me.TabPage8.Controls.Add(Me.GroupBox15)
+        Me.TabPage8.Controls.Add(Me.GroupBox2)
+        resources.ApplyResources(Me.TabPage8, "TabPage8")
+        Me.TabPage8.Name = "TabPage8"
+        Me.TabPage8.UseVisualStyleBackColor = True
+        '
+        'GroupBox15
+        '
+        Me.GroupBox15.Controls.Add(Me.CheckBoxSCAN)
+        Me.GroupBox15.Controls.Add(Me.ComboBoxPOW_ON_SELECT_CH)
+        Me.GroupBox15.Controls.Add(Me.Label98)
+        Me.GroupBox15.Controls.Add(Me.Label108)
+        Me.GroupBox15.Controls.Add(Me.ComboBox回讲信道)
+        Me.GroupBox15.Controls.Add(Me.Label99)
+        Me.GroupBox15.Controls.Add(Me.ComboBox优先信道回扫时间)
+        Me.GroupBox15.Controls.Add(Me.ComboBox接收保持时间)
+        Me.GroupBox15.Controls.Add(Me.Label101)
+        Me.GroupBox15.Controls.Add(Me.Label100)
+        Me.GroupBox15.Controls.Add(Me.ComboBox发射保持时间)
+        resources.ApplyResources(Me.GroupBox15, "GroupBox15")
+        Me.GroupBox15.Name = "GroupBox15"
+        Me.GroupBox15.TabStop = False
+        '
+        'CheckBoxSCAN
+        '
+        resources.ApplyResources(Me.CheckBoxSCAN, "CheckBoxSCAN")
+        Me.CheckBoxSCAN.Name = "CheckBoxSCAN"
+        Me.CheckBoxSCAN.UseVisualStyleBackColor = True
+        '
+        'ComboBoxPOW_ON_SELECT_CH
+        '
+        Me.ComboBoxPOW_ON_SELECT_CH.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBoxPOW_ON_SELECT_CH.FormattingEnabled = True
+        Me.ComboBoxPOW_ON_SELECT_CH.Items.AddRange(New Object() {resources.GetString("ComboBoxPOW_ON_SELECT_CH.Items"), resources.GetString("ComboBoxPOW_ON_SELECT_CH.Items1"), resources.GetString("ComboBoxPOW_ON_SELECT_CH.Items2"), resources.GetString("ComboBoxPOW_ON_SELECT_CH.Items3"), resources.GetString("ComboBoxPOW_ON_SELECT_CH.Items4"), resources.GetString("ComboBoxPOW_ON_SELECT_CH.Items5"), resources.GetString("ComboBoxPOW_ON_SELECT_CH.Items6"), resources.GetString("ComboBoxPOW_ON_SELECT_CH.Items7"), resources.GetString("ComboBoxPOW_ON_SELECT_CH.Items8"), resources.GetString("ComboBoxPOW_ON_SELECT_CH.Items9"), resources.GetString("ComboBoxPOW_ON_SELECT_CH.Items10"), resources.GetString("ComboBoxPOW_ON_SELECT_CH.Items11"), resources.GetString("ComboBoxPOW_ON_SELECT_CH.Items12"), resources.GetString("ComboBoxPOW_ON_SELECT_CH.Items13"), resources.GetString("ComboBoxPOW_ON_SELECT_CH.Items14"), resources.GetString("ComboBoxPOW_ON_SELECT_CH.Items15"), resources.GetString("ComboBoxPOW_ON_SELECT_CH.Items16")})
+        resources.ApplyResources(Me.ComboBoxPOW_ON_SELECT_CH, "ComboBoxPOW_ON_SELECT_CH")
+        Me.ComboBoxPOW_ON_SELECT_CH.Name = "ComboBoxPOW_ON_SELECT_CH"
+        '
+        'Label98
+        '
+        resources.ApplyResources(Me.Label98, "Label98")
+        Me.Label98.Name = "Label98"
+        '
+        'Label108
+        '
+        resources.ApplyResources(Me.Label108, "Label108")
+        Me.Label108.Name = "Label108"
+        '
+        'ComboBox回讲信道
+        '
+        Me.ComboBox回讲信道.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox回讲信道.FormattingEnabled = True
+        Me.ComboBox回讲信道.Items.AddRange(New Object() {resources.GetString("ComboBox回讲信道.Items"), resources.GetString("ComboBox回讲信道.Items1"), resources.GetString("ComboBox回讲信道.Items2"), resources.GetString("ComboBox回讲信道.Items3"), resources.GetString("ComboBox回讲信道.Items4"), resources.GetString("ComboBox回讲信道.Items5"), resources.GetString("ComboBox回讲信道.Items6"), resources.GetString("ComboBox回讲信道.Items7"), resources.GetString("ComboBox回讲信道.Items8"), resources.GetString("ComboBox回讲信道.Items9"), resources.GetString("ComboBox回讲信道.Items10"), resources.GetString("ComboBox回讲信道.Items11"), resources.GetString("ComboBox回讲信道.Items12"), resources.GetString("ComboBox回讲信道.Items13"), resources.GetString("ComboBox回讲信道.Items14"), resources.GetString("ComboBox回讲信道.Items15"), resources.GetString("ComboBox回讲信道.Items16")})
+        resources.ApplyResources(Me.ComboBox回讲信道, "ComboBox回讲信道")
+        Me.ComboBox回讲信道.Name = "ComboBox回讲信道"
+        '
+        'Label99
+        '
+        resources.ApplyResources(Me.Label99, "Label99")
+        Me.Label99.Name = "Label99"
+        '
+        'ComboBox优先信道回扫时间
+        '
+        Me.ComboBox优先信道回扫时间.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox优先信道回扫时间.FormattingEnabled = True
+        Me.ComboBox优先信道回扫时间.Items.AddRange(New Object() {resources.GetString("ComboBox优先信道回扫时间.Items"), resources.GetString("ComboBox优先信道回扫时间.Items1"), resources.GetString("ComboBox优先信道回扫时间.Items2"), resources.GetString("ComboBox优先信道回扫时间.Items3"), resources.GetString("ComboBox优先信道回扫时间.Items4"), resources.GetString("ComboBox优先信道回扫时间.Items5"), resources.GetString("ComboBox优先信道回扫时间.Items6"), resources.GetString("ComboBox优先信道回扫时间.Items7"), resources.GetString("ComboBox优先信道回扫时间.Items8"), resources.GetString("ComboBox优先信道回扫时间.Items9")})
+        resources.ApplyResources(Me.ComboBox优先信道回扫时间, "ComboBox优先信道回扫时间")
+        Me.ComboBox优先信道回扫时间.Name = "ComboBox优先信道回扫时间"
+        '
+        'ComboBox接收保持时间
+        '
+        Me.ComboBox接收保持时间.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox接收保持时间.FormattingEnabled = True
+        Me.ComboBox接收保持时间.Items.AddRange(New Object() {resources.GetString("ComboBox接收保持时间.Items"), resources.GetString("ComboBox接收保持时间.Items1"), resources.GetString("ComboBox接收保持时间.Items2"), resources.GetString("ComboBox接收保持时间.Items3"), resources.GetString("ComboBox接收保持时间.Items4"), resources.GetString("ComboBox接收保持时间.Items5"), resources.GetString("ComboBox接收保持时间.Items6"), resources.GetString("ComboBox接收保持时间.Items7"), resources.GetString("ComboBox接收保持时间.Items8"), resources.GetString("ComboBox接收保持时间.Items9")})
+        resources.ApplyResources(Me.ComboBox接收保持时间, "ComboBox接收保持时间")
+        Me.ComboBox接收保持时间.Name = "ComboBox接收保持时间"
+        '
+        'Label101
+        '
+        resources.ApplyResources(Me.Label101, "Label101")
+        Me.Label101.Name = "Label101"
+        '
+        'Label100
+        '
+        resources.ApplyResources(Me.Label100, "Label100")
+        Me.Label100.Name = "Label100"
+        '
+        'ComboBox发射保持时间
+        '
+        Me.ComboBox发射保持时间.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox发射保持时间.FormattingEnabled = True
+        Me.ComboBox发射保持时间.Items.AddRange(New Object() {resources.GetString("ComboBox发射保持时间.Items"), resources.GetString("ComboBox发射保持时间.Items1"), resources.GetString("ComboBox发射保持时间.Items2"), resources.GetString("ComboBox发射保持时间.Items3"), resources.GetString("ComboBox发射保持时间.Items4"), resources.GetString("ComboBox发射保持时间.Items5"), resources.GetString("ComboBox发射保持时间.Items6"), resources.GetString("ComboBox发射保持时间.Items7"), resources.GetString("ComboBox发射保持时间.Items8"), resources.GetString("ComboBox发射保持时间.Items9")})
+        resources.ApplyResources(Me.ComboBox发射保持时间, "ComboBox发射保持时间")
+        Me.ComboBox发射保持时间.Name = "ComboBox发射保持时间"
+        '
+        'TabPage3
+        '
+        Me.TabPage3.Controls.Add(Me.GroupBox14)
+        Me.TabPage3.Controls.Add(Me.GroupBoxDTMF)
+        resources.ApplyResources(Me.TabPage3, "TabPage3")
+        Me.TabPage3.Name = "TabPage3"
+        Me.TabPage3.UseVisualStyleBackColor = True
+        '
+        'GroupBox14
+        '
+        Me.GroupBox14.Controls.Add(Me.DataGridView2)
+        resources.ApplyResources(Me.GroupBox14, "GroupBox14")
+        Me.GroupBox14.Name = "GroupBox14"
+        Me.GroupBox14.TabStop = False
+        '
+        'DataGridView2
+        '
+        Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView2.AllowUserToDeleteRows = False
+        Me.DataGridView2.AllowUserToResizeColumns = False
+        Me.DataGridView2.AllowUserToResizeRows = False
+        Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column别名, Me.ColumnDTMF码})
+        resources.ApplyResources(Me.DataGridView2, "DataGridView2")
+        Me.DataGridView2.Name = "DataGridView2"
+        Me.DataGridView2.RowTemplate.Height = 23
+        '
+        'Column别名
+        '
+        resources.ApplyResources(Me.Column别名, "Column别名")
+        Me.Column别名.Name = "Column别名"
+        Me.Column别名.MaxInputLength = 8
+        Me.Column别名.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'ColumnDTMF码
+        '
+        resources.ApplyResources(Me.ColumnDTMF码, "ColumnDTMF码")
+        Me.ColumnDTMF码.Name = "ColumnDTMF码"
+        Me.ColumnDTMF码.MaxInputLength = 16
+        Me.ColumnDTMF码.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'GroupBoxDTMF
+        '
+        Me.GroupBoxDTMF.Controls.Add(Me.ComboBoxD_CodeAssignment)
+        Me.GroupBoxDTMF.Controls.Add(Me.Label113)
+        Me.GroupBoxDTMF.Controls.Add(Me.ComboBoxDigitTimer)
+        Me.GroupBoxDTMF.Controls.Add(Me.Label115)
+        Me.GroupBoxDTMF.Controls.Add(Me.ComboBoxPer_Timer)
+        Me.GroupBoxDTMF.Controls.Add(Me.Label116)
+        Me.GroupBoxDTMF.Controls.Add(Me.CheckBox2)
+        Me.GroupBoxDTMF.Controls.Add(Me.ComboBoxToneTimer)
+        Me.GroupBoxDTMF.Controls.Add(Me.Label119)
+        Me.GroupBoxDTMF.Controls.Add(Me.ComboBoxDTMFHoldTimer)
+        Me.GroupBoxDTMF.Controls.Add(Me.Label120)
+        Me.GroupBoxDTMF.Controls.Add(Me.ComboBoxIntervalTimer)
+        Me.GroupBoxDTMF.Controls.Add(Me.Label121)
+        resources.ApplyResources(Me.GroupBoxDTMF, "GroupBoxDTMF")
+        Me.GroupBoxDTMF.Name = "GroupBoxDTMF"
+        Me.GroupBoxDTMF.TabStop = False
+        '
+        'ComboBoxD_CodeAssignment
+        '
+        Me.ComboBoxD_CodeAssignment.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBoxD_CodeAssignment.FormattingEnabled = True
+        Me.ComboBoxD_CodeAssignment.Items.AddRange(New Object() {resources.GetString("ComboBoxD_CodeAssignment.Items"), resources.GetString("ComboBoxD_CodeAssignment.Items1"), resources.GetString("ComboBoxD_CodeAssignment.Items2"), resources.GetString("ComboBoxD_CodeAssignment.Items3"), resources.GetString("ComboBoxD_CodeAssignment.Items4"), resources.GetString("ComboBoxD_CodeAssignment.Items5"), resources.GetString("ComboBoxD_CodeAssignment.Items6"), resources.GetString("ComboBoxD_CodeAssignment.Items7"), resources.GetString("ComboBoxD_CodeAssignment.Items8"), resources.GetString("ComboBoxD_CodeAssignment.Items9"), resources.GetString("ComboBoxD_CodeAssignment.Items10"), resources.GetString("ComboBoxD_CodeAssignment.Items11"), resources.GetString("ComboBoxD_CodeAssignment.Items12"), resources.GetString("ComboBoxD_CodeAssignment.Items13"), resources.GetString("ComboBoxD_CodeAssignment.Items14"), resources.GetString("ComboBoxD_CodeAssignment.Items15")})
+        resources.ApplyResources(Me.ComboBoxD_CodeAssignment, "ComboBoxD_CodeAssignment")
+        Me.ComboBoxD_CodeAssignment.Name = "ComboBoxD_CodeAssignment"
+        '
+        'Label113
+        '
+        resources.ApplyResources(Me.Label113, "Label113")
+        Me.Label113.Name = "Label113"
+        '
+        'ComboBoxDigitTimer
+        '
+        Me.ComboBoxDigitTimer.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBoxDigitTimer.FormattingEnabled = True
+        Me.ComboBoxDigitTimer.Items.AddRange(New Object() {resources.GetString("ComboBoxDigitTimer.Items"), resources.GetString("ComboBoxDigitTimer.Items1"), resources.GetString("ComboBoxDigitTimer.Items2"), resources.GetString("ComboBoxDigitTimer.Items3"), resources.GetString("ComboBoxDigitTimer.Items4"), resources.GetString("ComboBoxDigitTimer.Items5"), resources.GetString("ComboBoxDigitTimer.Items6"), resources.GetString("ComboBoxDigitTimer.Items7"), resources.GetString("ComboBoxDigitTimer.Items8"), resources.GetString("ComboBoxDigitTimer.Items9")})
+        resources.ApplyResources(Me.ComboBoxDigitTimer, "ComboBoxDigitTimer")
+        Me.ComboBoxDigitTimer.Name = "ComboBoxDigitTimer"
+        '
+        'Label115
+        '
+        resources.ApplyResources(Me.Label115, "Label115")
+        Me.Label115.Name = "Label115"
+        '
+        'ComboBoxPer_Timer
+        '
+        Me.ComboBoxPer_Timer.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBoxPer_Timer.FormattingEnabled = True
+        Me.ComboBoxPer_Timer.Items.AddRange(New Object() {resources.GetString("ComboBoxPer_Timer.Items"), resources.GetString("ComboBoxPer_Timer.Items1"), resources.GetString("ComboBoxPer_Timer.Items2"), resources.GetString("ComboBoxPer_Timer.Items3"), resources.GetString("ComboBoxPer_Timer.Items4"), resources.GetString("ComboBoxPer_Timer.Items5"), resources.GetString("ComboBoxPer_Timer.Items6"), resources.GetString("ComboBoxPer_Timer.Items7"), resources.GetString("ComboBoxPer_Timer.Items8"), resources.GetString("ComboBoxPer_Timer.Items9")})
+        resources.ApplyResources(Me.ComboBoxPer_Timer, "ComboBoxPer_Timer")
+        Me.ComboBoxPer_Timer.Name = "ComboBoxPer_Timer"
+        '
+        'Label116
+        '
+        resources.ApplyResources(Me.Label116, "Label116")
+        Me.Label116.Name = "Label116"
+        '
+        'CheckBox2
+        '
+        resources.ApplyResources(Me.CheckBox2, "CheckBox2")
+        Me.CheckBox2.Name = "CheckBox2"
+        Me.CheckBox2.UseVisualStyleBackColor = True
+        '
+        'ComboBoxToneTimer
+        '
+        Me.ComboBoxToneTimer.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBoxToneTimer.FormattingEnabled = True
+        Me.ComboBoxToneTimer.Items.AddRange(New Object() {resources.GetString("ComboBoxToneTimer.Items"), resources.GetString("ComboBoxToneTimer.Items1"), resources.GetString("ComboBoxToneTimer.Items2"), resources.GetString("ComboBoxToneTimer.Items3"), resources.GetString("ComboBoxToneTimer.Items4"), resources.GetString("ComboBoxToneTimer.Items5"), resources.GetString("ComboBoxToneTimer.Items6"), resources.GetString("ComboBoxToneTimer.Items7"), resources.GetString("ComboBoxToneTimer.Items8"), resources.GetString("ComboBoxToneTimer.Items9")})
+        resources.ApplyResources(Me.ComboBoxToneTimer, "ComboBoxToneTimer")
+        Me.ComboBoxToneTimer.Name = "ComboBoxToneTimer"
+        '
+        'Label119
+        '
+        resources.ApplyResources(Me.Label119, "Label119")
+        Me.Label119.Name = "Label119"
+        '
+        'ComboBoxDTMFHoldTimer
+        '
+        Me.ComboBoxDTMFHoldTimer.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBoxDTMFHoldTimer.FormattingEnabled = True
+        Me.ComboBoxDTMFHoldTimer.Items.AddRange(New Object() {resources.GetString("ComboBoxDTMFHoldTimer.Items"), resources.GetString("ComboBoxDTMFHoldTimer.Items1"), resources.GetString("ComboBoxDTMFHoldTimer.Items2"), resources.GetString("ComboBoxDTMFHoldTimer.Items3"), resources.GetString("ComboBoxDTMFHoldTimer.Items4"), resources.GetString("ComboBoxDTMFHoldTimer.Items5"), resources.GetString("ComboBoxDTMFHoldTimer.Items6"), resources.GetString("ComboBoxDTMFHoldTimer.Items7"), resources.GetString("ComboBoxDTMFHoldTimer.Items8"), resources.GetString("ComboBoxDTMFHoldTimer.Items9")})
+        resources.ApplyResources(Me.ComboBoxDTMFHoldTimer, "ComboBoxDTMFHoldTimer")
+        Me.ComboBoxDTMFHoldTimer.Name = "ComboBoxDTMFHoldTimer"
+        '
+        'Label120
+        '
+        resources.ApplyResources(Me.Label120, "Label120")
+        Me.Label120.Name = "Label120"
+    End Sub
+
 End Class

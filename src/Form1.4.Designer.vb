@@ -655,4 +655,563 @@ Partial Class Form1
         Me.NumericUpDownpkdet_th_l_w.Name = "NumericUpDownpkdet_th_l_w"
     End Sub
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart6()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
+        Me.NumericUpDownpkdet_th_l_w.Value = New Decimal(New Integer() {7, 0, 0, 0})
+        '
+        'NumericUpDownpkdet_th_h_w
+        '
+        resources.ApplyResources(Me.NumericUpDownpkdet_th_h_w, "NumericUpDownpkdet_th_h_w")
+        Me.NumericUpDownpkdet_th_h_w.Maximum = New Decimal(New Integer() {127, 0, 0, 0})
+        Me.NumericUpDownpkdet_th_h_w.Name = "NumericUpDownpkdet_th_h_w"
+        Me.NumericUpDownpkdet_th_h_w.Value = New Decimal(New Integer() {8, 0, 0, 0})
+        '
+        'Label43
+        '
+        resources.ApplyResources(Me.Label43, "Label43")
+        Me.Label43.Name = "Label43"
+        '
+        'CheckBoxsq_pkdet_n
+        '
+        resources.ApplyResources(Me.CheckBoxsq_pkdet_n, "CheckBoxsq_pkdet_n")
+        Me.CheckBoxsq_pkdet_n.Name = "CheckBoxsq_pkdet_n"
+        Me.CheckBoxsq_pkdet_n.UseVisualStyleBackColor = True
+        '
+        'CheckBoxsq_fm_modu_n
+        '
+        resources.ApplyResources(Me.CheckBoxsq_fm_modu_n, "CheckBoxsq_fm_modu_n")
+        Me.CheckBoxsq_fm_modu_n.Name = "CheckBoxsq_fm_modu_n"
+        Me.CheckBoxsq_fm_modu_n.UseVisualStyleBackColor = True
+        '
+        'CheckBoxsq_pkdet_w
+        '
+        resources.ApplyResources(Me.CheckBoxsq_pkdet_w, "CheckBoxsq_pkdet_w")
+        Me.CheckBoxsq_pkdet_w.Name = "CheckBoxsq_pkdet_w"
+        Me.CheckBoxsq_pkdet_w.UseVisualStyleBackColor = True
+        '
+        'CheckBoxsq_fm_modu_w
+        '
+        resources.ApplyResources(Me.CheckBoxsq_fm_modu_w, "CheckBoxsq_fm_modu_w")
+        Me.CheckBoxsq_fm_modu_w.Name = "CheckBoxsq_fm_modu_w"
+        Me.CheckBoxsq_fm_modu_w.UseVisualStyleBackColor = True
+        '
+        'TabPage6
+        '
+        Me.TabPage6.Controls.Add(Me.GroupBox9)
+        Me.TabPage6.Controls.Add(Me.Label71)
+        Me.TabPage6.Controls.Add(Me.ButtonDebugMode)
+        Me.TabPage6.Controls.Add(Me.TextBoxDebugParrword)
+        resources.ApplyResources(Me.TabPage6, "TabPage6")
+        Me.TabPage6.Name = "TabPage6"
+        Me.TabPage6.UseVisualStyleBackColor = True
+        '
+        'GroupBox9
+        '
+        Me.GroupBox9.Controls.Add(Me.CheckBox写频快捷键Alt)
+        Me.GroupBox9.Controls.Add(Me.CheckBox整机快捷键)
+        Me.GroupBox9.Controls.Add(Me.ButtonAll_Write)
+        Me.GroupBox9.Controls.Add(Me.Button退出调试)
+        Me.GroupBox9.Controls.Add(Me.NumericUpDownHP_HF)
+        Me.GroupBox9.Controls.Add(Me.NumericUpDownHP_MF)
+        Me.GroupBox9.Controls.Add(Me.NumericUpDownHP_LF)
+        Me.GroupBox9.Controls.Add(Me.Label84)
+        Me.GroupBox9.Controls.Add(Me.Label85)
+        Me.GroupBox9.Controls.Add(Me.Label86)
+        Me.GroupBox9.Controls.Add(Me.NumericUpDownMP_HF)
+        Me.GroupBox9.Controls.Add(Me.NumericUpDownMP_MF)
+        Me.GroupBox9.Controls.Add(Me.NumericUpDownMP_LF)
+        Me.GroupBox9.Controls.Add(Me.Label81)
+        Me.GroupBox9.Controls.Add(Me.Label82)
+        Me.GroupBox9.Controls.Add(Me.Label83)
+        Me.GroupBox9.Controls.Add(Me.NumericUpDownLP_HF)
+        Me.GroupBox9.Controls.Add(Me.NumericUpDownLP_MF)
+        Me.GroupBox9.Controls.Add(Me.NumericUpDownLP_LF)
+        Me.GroupBox9.Controls.Add(Me.Label80)
+        Me.GroupBox9.Controls.Add(Me.Label73)
+        Me.GroupBox9.Controls.Add(Me.Label72)
+        Me.GroupBox9.Controls.Add(Me.Button启动调试)
+        resources.ApplyResources(Me.GroupBox9, "GroupBox9")
+        Me.GroupBox9.Name = "GroupBox9"
+        Me.GroupBox9.TabStop = False
+        '
+        'CheckBox写频快捷键Alt
+        '
+        resources.ApplyResources(Me.CheckBox写频快捷键Alt, "CheckBox写频快捷键Alt")
+        Me.CheckBox写频快捷键Alt.Name = "CheckBox写频快捷键Alt"
+        Me.CheckBox写频快捷键Alt.UseVisualStyleBackColor = True
+        '
+        'CheckBox整机快捷键
+        '
+        resources.ApplyResources(Me.CheckBox整机快捷键, "CheckBox整机快捷键")
+        Me.CheckBox整机快捷键.Name = "CheckBox整机快捷键"
+        Me.CheckBox整机快捷键.UseVisualStyleBackColor = True
+        '
+        'ButtonAll_Write
+        '
+        resources.ApplyResources(Me.ButtonAll_Write, "ButtonAll_Write")
+        Me.ButtonAll_Write.Name = "ButtonAll_Write"
+        Me.ButtonAll_Write.UseVisualStyleBackColor = True
+        '
+        'Button退出调试
+        '
+        resources.ApplyResources(Me.Button退出调试, "Button退出调试")
+        Me.Button退出调试.Name = "Button退出调试"
+        Me.Button退出调试.UseVisualStyleBackColor = True
+        '
+        'NumericUpDownHP_HF
+        '
+        resources.ApplyResources(Me.NumericUpDownHP_HF, "NumericUpDownHP_HF")
+        Me.NumericUpDownHP_HF.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
+        Me.NumericUpDownHP_HF.Name = "NumericUpDownHP_HF"
+        Me.NumericUpDownHP_HF.Value = New Decimal(New Integer() {200, 0, 0, 0})
+        '
+        'NumericUpDownHP_MF
+        '
+        resources.ApplyResources(Me.NumericUpDownHP_MF, "NumericUpDownHP_MF")
+        Me.NumericUpDownHP_MF.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
+        Me.NumericUpDownHP_MF.Name = "NumericUpDownHP_MF"
+        Me.NumericUpDownHP_MF.Value = New Decimal(New Integer() {200, 0, 0, 0})
+        '
+        'NumericUpDownHP_LF
+        '
+        resources.ApplyResources(Me.NumericUpDownHP_LF, "NumericUpDownHP_LF")
+        Me.NumericUpDownHP_LF.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
+        Me.NumericUpDownHP_LF.Name = "NumericUpDownHP_LF"
+        Me.NumericUpDownHP_LF.Value = New Decimal(New Integer() {200, 0, 0, 0})
+        '
+        'Label84
+        '
+        resources.ApplyResources(Me.Label84, "Label84")
+        Me.Label84.Name = "Label84"
+        '
+        'Label85
+        '
+        resources.ApplyResources(Me.Label85, "Label85")
+        Me.Label85.Name = "Label85"
+        '
+        'Label86
+        '
+        resources.ApplyResources(Me.Label86, "Label86")
+        Me.Label86.Name = "Label86"
+        '
+        'NumericUpDownMP_HF
+        '
+        resources.ApplyResources(Me.NumericUpDownMP_HF, "NumericUpDownMP_HF")
+        Me.NumericUpDownMP_HF.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
+        Me.NumericUpDownMP_HF.Name = "NumericUpDownMP_HF"
+        Me.NumericUpDownMP_HF.Value = New Decimal(New Integer() {140, 0, 0, 0})
+        '
+        'NumericUpDownMP_MF
+        '
+        resources.ApplyResources(Me.NumericUpDownMP_MF, "NumericUpDownMP_MF")
+        Me.NumericUpDownMP_MF.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
+        Me.NumericUpDownMP_MF.Name = "NumericUpDownMP_MF"
+        Me.NumericUpDownMP_MF.Value = New Decimal(New Integer() {140, 0, 0, 0})
+        '
+        'NumericUpDownMP_LF
+        '
+        resources.ApplyResources(Me.NumericUpDownMP_LF, "NumericUpDownMP_LF")
+        Me.NumericUpDownMP_LF.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
+        Me.NumericUpDownMP_LF.Name = "NumericUpDownMP_LF"
+        Me.NumericUpDownMP_LF.Value = New Decimal(New Integer() {140, 0, 0, 0})
+        '
+        'Label81
+        '
+        resources.ApplyResources(Me.Label81, "Label81")
+        Me.Label81.Name = "Label81"
+        '
+        'Label82
+        '
+        resources.ApplyResources(Me.Label82, "Label82")
+        Me.Label82.Name = "Label82"
+        '
+        'Label83
+        '
+        resources.ApplyResources(Me.Label83, "Label83")
+        Me.Label83.Name = "Label83"
+        '
+        'NumericUpDownLP_HF
+        '
+        resources.ApplyResources(Me.NumericUpDownLP_HF, "NumericUpDownLP_HF")
+        Me.NumericUpDownLP_HF.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
+        Me.NumericUpDownLP_HF.Name = "NumericUpDownLP_HF"
+        Me.NumericUpDownLP_HF.Value = New Decimal(New Integer() {60, 0, 0, 0})
+        '
+        'NumericUpDownLP_MF
+        '
+        resources.ApplyResources(Me.NumericUpDownLP_MF, "NumericUpDownLP_MF")
+        Me.NumericUpDownLP_MF.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
+        Me.NumericUpDownLP_MF.Name = "NumericUpDownLP_MF"
+        Me.NumericUpDownLP_MF.Value = New Decimal(New Integer() {60, 0, 0, 0})
+        '
+        'NumericUpDownLP_LF
+        '
+        resources.ApplyResources(Me.NumericUpDownLP_LF, "NumericUpDownLP_LF")
+        Me.NumericUpDownLP_LF.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
+        Me.NumericUpDownLP_LF.Name = "NumericUpDownLP_LF"
+        Me.NumericUpDownLP_LF.Value = New Decimal(New Integer() {60, 0, 0, 0})
+        '
+        'Label80
+        '
+        resources.ApplyResources(Me.Label80, "Label80")
+        Me.Label80.Name = "Label80"
+        '
+        'Label73
+        '
+        resources.ApplyResources(Me.Label73, "Label73")
+        Me.Label73.Name = "Label73"
+        '
+        'Label72
+        '
+        resources.ApplyResources(Me.Label72, "Label72")
+        Me.Label72.Name = "Label72"
+        '
+        'Button启动调试
+        '
+        resources.ApplyResources(Me.Button启动调试, "Button启动调试")
+        Me.Button启动调试.Name = "Button启动调试"
+        Me.Button启动调试.UseVisualStyleBackColor = True
+        '
+        'Label71
+        '
+        resources.ApplyResources(Me.Label71, "Label71")
+        Me.Label71.Name = "Label71"
+        '
+        'ButtonDebugMode
+        '
+        resources.ApplyResources(Me.ButtonDebugMode, "ButtonDebugMode")
+        Me.ButtonDebugMode.Name = "ButtonDebugMode"
+        Me.ButtonDebugMode.UseVisualStyleBackColor = True
+        '
+        'TextBoxDebugParrword
+        '
+        resources.ApplyResources(Me.TextBoxDebugParrword, "TextBoxDebugParrword")
+        Me.TextBoxDebugParrword.Name = "TextBoxDebugParrword"
+        '
+        'GroupBox参数
+        '
+        Me.GroupBox参数.Controls.Add(Me.TextBoxFreqH)
+        Me.GroupBox参数.Controls.Add(Me.TextBoxFreqM)
+        Me.GroupBox参数.Controls.Add(Me.TextBoxFreqL)
+        Me.GroupBox参数.Controls.Add(Me.TextBox参考晶体)
+        Me.GroupBox参数.Controls.Add(Me.TextBox中频)
+        Me.GroupBox参数.Controls.Add(Me.Label11)
+        Me.GroupBox参数.Controls.Add(Me.Label10)
+        Me.GroupBox参数.Controls.Add(Me.TextBox390电调电压)
+        Me.GroupBox参数.Controls.Add(Me.TextBox370电调电压)
+        Me.GroupBox参数.Controls.Add(Me.TextBox350电调电压)
+        Me.GroupBox参数.Controls.Add(Me.Label9)
+        Me.GroupBox参数.Controls.Add(Me.Label8)
+        Me.GroupBox参数.Controls.Add(Me.Label7)
+        Me.GroupBox参数.Controls.Add(Me.Label双音码静音时间)
+        Me.GroupBox参数.Controls.Add(Me.ComboBox双音码静音时间)
+        Me.GroupBox参数.Controls.Add(Me.Label首位码延时时间)
+        Me.GroupBox参数.Controls.Add(Me.ComboBox首位码延时时间)
+        Me.GroupBox参数.Controls.Add(Me.Label双音码延时时间)
+        Me.GroupBox参数.Controls.Add(Me.ComboBox双音码延时时间)
+        Me.GroupBox参数.Controls.Add(Me.LabelPTTID)
+        Me.GroupBox参数.Controls.Add(Me.CheckBox侧音)
+        Me.GroupBox参数.Controls.Add(Me.ComboBoxPTTID)
+        Me.GroupBox参数.Controls.Add(Me.LabelPTTID码)
+        Me.GroupBox参数.Controls.Add(Me.TextBoxPTTID码)
+        Me.GroupBox参数.Controls.Add(Me.Label18)
+        Me.GroupBox参数.Controls.Add(Me.ComboBox预载波时间)
+        Me.GroupBox参数.Controls.Add(Me.Label19)
+        Me.GroupBox参数.Controls.Add(Me.ComboBox特殊码延时)
+        Me.GroupBox参数.Controls.Add(Me.Label20)
+        Me.GroupBox参数.Controls.Add(Me.ComboBox自动复位时间)
+        Me.GroupBox参数.Controls.Add(Me.Label21)
+        Me.GroupBox参数.Controls.Add(Me.ComboBox组码)
+        Me.GroupBox参数.Controls.Add(Me.Label22)
+        Me.GroupBox参数.Controls.Add(Me.ComboBoxDTMF工作状态)
+        Me.GroupBox参数.Controls.Add(Me.Label23)
+        Me.GroupBox参数.Controls.Add(Me.TextBox遥晕)
+        Me.GroupBox参数.Controls.Add(Me.Label24)
+        Me.GroupBox参数.Controls.Add(Me.TextBox遥毙)
+        Me.GroupBox参数.Controls.Add(Me.Label25)
+        Me.GroupBox参数.Controls.Add(Me.TextBox激活)
+        Me.GroupBox参数.Controls.Add(Me.CheckBox发送ANI)
+        resources.ApplyResources(Me.GroupBox参数, "GroupBox参数")
+        Me.GroupBox参数.Name = "GroupBox参数"
+        Me.GroupBox参数.TabStop = False
+        '
+        'TextBoxFreqH
+        '
+        resources.ApplyResources(Me.TextBoxFreqH, "TextBoxFreqH")
+        Me.TextBoxFreqH.Name = "TextBoxFreqH"
+        '
+        'TextBoxFreqM
+        '
+        resources.ApplyResources(Me.TextBoxFreqM, "TextBoxFreqM")
+        Me.TextBoxFreqM.Name = "TextBoxFreqM"
+        '
+        'TextBoxFreqL
+        '
+        resources.ApplyResources(Me.TextBoxFreqL, "TextBoxFreqL")
+        Me.TextBoxFreqL.Name = "TextBoxFreqL"
+        '
+        'TextBox参考晶体
+        '
+        resources.ApplyResources(Me.TextBox参考晶体, "TextBox参考晶体")
+        Me.TextBox参考晶体.Name = "TextBox参考晶体"
+        '
+        'TextBox中频
+        '
+        resources.ApplyResources(Me.TextBox中频, "TextBox中频")
+        Me.TextBox中频.Name = "TextBox中频"
+        '
+        'Label11
+        '
+        resources.ApplyResources(Me.Label11, "Label11")
+        Me.Label11.Name = "Label11"
+        '
+        'Label10
+        '
+        resources.ApplyResources(Me.Label10, "Label10")
+        Me.Label10.Name = "Label10"
+        '
+        'TextBox390电调电压
+        '
+        resources.ApplyResources(Me.TextBox390电调电压, "TextBox390电调电压")
+        Me.TextBox390电调电压.Name = "TextBox390电调电压"
+        '
+        'TextBox370电调电压
+        '
+        resources.ApplyResources(Me.TextBox370电调电压, "TextBox370电调电压")
+        Me.TextBox370电调电压.Name = "TextBox370电调电压"
+        '
+        'TextBox350电调电压
+        '
+        resources.ApplyResources(Me.TextBox350电调电压, "TextBox350电调电压")
+        Me.TextBox350电调电压.Name = "TextBox350电调电压"
+        '
+        'Label9
+        '
+        resources.ApplyResources(Me.Label9, "Label9")
+        Me.Label9.Name = "Label9"
+        '
+        'Label8
+        '
+        resources.ApplyResources(Me.Label8, "Label8")
+        Me.Label8.Name = "Label8"
+        '
+        'Label7
+        '
+        resources.ApplyResources(Me.Label7, "Label7")
+        Me.Label7.Name = "Label7"
+        '
+        'Label双音码静音时间
+        '
+        resources.ApplyResources(Me.Label双音码静音时间, "Label双音码静音时间")
+        Me.Label双音码静音时间.Name = "Label双音码静音时间"
+        '
+        'ComboBox双音码静音时间
+        '
+        Me.ComboBox双音码静音时间.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox双音码静音时间.FormattingEnabled = True
+        Me.ComboBox双音码静音时间.Items.AddRange(New Object() {resources.GetString("ComboBox双音码静音时间.Items"), resources.GetString("ComboBox双音码静音时间.Items1")})
+        resources.ApplyResources(Me.ComboBox双音码静音时间, "ComboBox双音码静音时间")
+        Me.ComboBox双音码静音时间.Name = "ComboBox双音码静音时间"
+        '
+        'Label首位码延时时间
+        '
+        resources.ApplyResources(Me.Label首位码延时时间, "Label首位码延时时间")
+        Me.Label首位码延时时间.Name = "Label首位码延时时间"
+        '
+        'ComboBox首位码延时时间
+        '
+        Me.ComboBox首位码延时时间.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox首位码延时时间.FormattingEnabled = True
+        Me.ComboBox首位码延时时间.Items.AddRange(New Object() {resources.GetString("ComboBox首位码延时时间.Items"), resources.GetString("ComboBox首位码延时时间.Items1")})
+        resources.ApplyResources(Me.ComboBox首位码延时时间, "ComboBox首位码延时时间")
+        Me.ComboBox首位码延时时间.Name = "ComboBox首位码延时时间"
+        '
+        'Label双音码延时时间
+        '
+        resources.ApplyResources(Me.Label双音码延时时间, "Label双音码延时时间")
+        Me.Label双音码延时时间.Name = "Label双音码延时时间"
+        '
+        'ComboBox双音码延时时间
+        '
+        Me.ComboBox双音码延时时间.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox双音码延时时间.FormattingEnabled = True
+        Me.ComboBox双音码延时时间.Items.AddRange(New Object() {resources.GetString("ComboBox双音码延时时间.Items"), resources.GetString("ComboBox双音码延时时间.Items1")})
+        resources.ApplyResources(Me.ComboBox双音码延时时间, "ComboBox双音码延时时间")
+        Me.ComboBox双音码延时时间.Name = "ComboBox双音码延时时间"
+        '
+        'LabelPTTID
+        '
+        resources.ApplyResources(Me.LabelPTTID, "LabelPTTID")
+        Me.LabelPTTID.Name = "LabelPTTID"
+        '
+        'CheckBox侧音
+        '
+        resources.ApplyResources(Me.CheckBox侧音, "CheckBox侧音")
+        Me.CheckBox侧音.Name = "CheckBox侧音"
+        Me.CheckBox侧音.UseVisualStyleBackColor = True
+        '
+        'ComboBoxPTTID
+        '
+        Me.ComboBoxPTTID.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBoxPTTID.FormattingEnabled = True
+        Me.ComboBoxPTTID.Items.AddRange(New Object() {resources.GetString("ComboBoxPTTID.Items"), resources.GetString("ComboBoxPTTID.Items1")})
+        resources.ApplyResources(Me.ComboBoxPTTID, "ComboBoxPTTID")
+        Me.ComboBoxPTTID.Name = "ComboBoxPTTID"
+        '
+        'LabelPTTID码
+        '
+        resources.ApplyResources(Me.LabelPTTID码, "LabelPTTID码")
+        Me.LabelPTTID码.Name = "LabelPTTID码"
+        '
+        'TextBoxPTTID码
+        '
+        resources.ApplyResources(Me.TextBoxPTTID码, "TextBoxPTTID码")
+        Me.TextBoxPTTID码.Name = "TextBoxPTTID码"
+        '
+        'Label18
+        '
+        resources.ApplyResources(Me.Label18, "Label18")
+        Me.Label18.Name = "Label18"
+        '
+        'ComboBox预载波时间
+        '
+        Me.ComboBox预载波时间.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox预载波时间.FormattingEnabled = True
+        Me.ComboBox预载波时间.Items.AddRange(New Object() {resources.GetString("ComboBox预载波时间.Items"), resources.GetString("ComboBox预载波时间.Items1")})
+        resources.ApplyResources(Me.ComboBox预载波时间, "ComboBox预载波时间")
+        Me.ComboBox预载波时间.Name = "ComboBox预载波时间"
+        '
+        'Label19
+        '
+        resources.ApplyResources(Me.Label19, "Label19")
+        Me.Label19.Name = "Label19"
+        '
+        'ComboBox特殊码延时
+        '
+        Me.ComboBox特殊码延时.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox特殊码延时.FormattingEnabled = True
+        Me.ComboBox特殊码延时.Items.AddRange(New Object() {resources.GetString("ComboBox特殊码延时.Items"), resources.GetString("ComboBox特殊码延时.Items1")})
+        resources.ApplyResources(Me.ComboBox特殊码延时, "ComboBox特殊码延时")
+        Me.ComboBox特殊码延时.Name = "ComboBox特殊码延时"
+        '
+        'Label20
+        '
+        resources.ApplyResources(Me.Label20, "Label20")
+        Me.Label20.Name = "Label20"
+        '
+        'ComboBox自动复位时间
+        '
+        Me.ComboBox自动复位时间.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox自动复位时间.FormattingEnabled = True
+        Me.ComboBox自动复位时间.Items.AddRange(New Object() {resources.GetString("ComboBox自动复位时间.Items"), resources.GetString("ComboBox自动复位时间.Items1")})
+        resources.ApplyResources(Me.ComboBox自动复位时间, "ComboBox自动复位时间")
+        Me.ComboBox自动复位时间.Name = "ComboBox自动复位时间"
+        '
+        'Label21
+        '
+        resources.ApplyResources(Me.Label21, "Label21")
+        Me.Label21.Name = "Label21"
+        '
+        'ComboBox组码
+        '
+        Me.ComboBox组码.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox组码.FormattingEnabled = True
+        Me.ComboBox组码.Items.AddRange(New Object() {resources.GetString("ComboBox组码.Items"), resources.GetString("ComboBox组码.Items1")})
+        resources.ApplyResources(Me.ComboBox组码, "ComboBox组码")
+        Me.ComboBox组码.Name = "ComboBox组码"
+        '
+        'Label22
+        '
+        resources.ApplyResources(Me.Label22, "Label22")
+        Me.Label22.Name = "Label22"
+        '
+        'ComboBoxDTMF工作状态
+        '
+        Me.ComboBoxDTMF工作状态.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBoxDTMF工作状态.FormattingEnabled = True
+        Me.ComboBoxDTMF工作状态.Items.AddRange(New Object() {resources.GetString("ComboBoxDTMF工作状态.Items"), resources.GetString("ComboBoxDTMF工作状态.Items1")})
+        resources.ApplyResources(Me.ComboBoxDTMF工作状态, "ComboBoxDTMF工作状态")
+        Me.ComboBoxDTMF工作状态.Name = "ComboBoxDTMF工作状态"
+        '
+        'Label23
+        '
+        resources.ApplyResources(Me.Label23, "Label23")
+        Me.Label23.Name = "Label23"
+        '
+        'TextBox遥晕
+        '
+        resources.ApplyResources(Me.TextBox遥晕, "TextBox遥晕")
+        Me.TextBox遥晕.Name = "TextBox遥晕"
+        '
+        'Label24
+        '
+        resources.ApplyResources(Me.Label24, "Label24")
+        Me.Label24.Name = "Label24"
+        '
+        'TextBox遥毙
+        '
+        resources.ApplyResources(Me.TextBox遥毙, "TextBox遥毙")
+        Me.TextBox遥毙.Name = "TextBox遥毙"
+        '
+        'Label25
+        '
+        resources.ApplyResources(Me.Label25, "Label25")
+        Me.Label25.Name = "Label25"
+        '
+        'TextBox激活
+        '
+        resources.ApplyResources(Me.TextBox激活, "TextBox激活")
+        Me.TextBox激活.Name = "TextBox激活"
+        '
+        'CheckBox发送ANI
+        '
+        resources.ApplyResources(Me.CheckBox发送ANI, "CheckBox发送ANI")
+        Me.CheckBox发送ANI.Name = "CheckBox发送ANI"
+        Me.CheckBox发送ANI.UseVisualStyleBackColor = True
+        '
+        'ColumnDTMF码1
+        '
+        resources.ApplyResources(Me.ColumnDTMF码1, "ColumnDTMF码1")
+        Me.ColumnDTMF码1.Name = "ColumnDTMF码1"
+        Me.ColumnDTMF码1.MaxInputLength = 16
+        Me.ColumnDTMF码1.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'Column别名1
+        '
+        resources.ApplyResources(Me.Column别名1, "Column别名1")
+        Me.Column别名1.Name = "Column别名1"
+        Me.Column别名1.MaxInputLength = 8
+        Me.Column别名1.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'Column接收频率
+        '
+        resources.ApplyResources(Me.Column接收频率, "Column接收频率")
+        Me.Column接收频率.Name = "Column接收频率"
+        Me.Column接收频率.MaxInputLength = 9
+        Me.Column接收频率.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'Column发射频率
+        '
+        resources.ApplyResources(Me.Column发射频率, "Column发射频率")
+        Me.Column发射频率.Name = "Column发射频率"
+        Me.Column发射频率.MaxInputLength = 9
+        Me.Column发射频率.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'Column亚音频解码
+        '
+        Me.Column亚音频解码.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.Column亚音频解码.DisplayStyle = System.Windows.Forms.DataGridViewComboBoxDisplayStyle.Nothing
+        resources.ApplyResources(Me.Column亚音频解码, "Column亚音频解码")
+        Me.Column亚音频解码.Items.AddRange(New Object() {"OFF", "67.0", "69.3", "71.9", "74.4", "77.0", "79.7", "82.5", "85.4", "88.5", "91.5", "94.8", "97.4", "100.0", "103.5", "107.2", "110.9", "114.8", "118.8", "123.0", "127.3", "131.8", "136.5", "141.3", "146.2", "151.4", "156.7", "162.2", "167.9", "173.8", "179.9", "186.2", "192.8", "203.5", "210.7", "218.1", "225.7", "233.6", "241.8", "250.3", "D023N", "D025N", "D026N", "D031N", "D032N", "D043N", "D047N", "D051N", "D054N", "D065N", "D071N", "D072N", "D073N", "D074N", "D114N", "D115N", "D116N", "D125N", "D131N", "D132N", "D134N", "D143N", "D152N", "D155N", "D156N", "D162N", "D165N", "D172N", "D174N", "D205N", "D223N", "D226N", "D243N", "D244N", "D245N", "D251N", "D261N", "D263N", "D265N", "D271N", "D306N", "D311N", "D315N", "D331N", "D343N", "D346N", "D351N", "D364N", "D365N", "D371N", "D411N", "D412N", "D413N", "D423N", "D431N", "D432N", "D445N", "D464N", "D465N", "D466N", "D503N", "D506N", "D516N", "D532N", "D546N", "D565N", "D606N", "D612N", "D624N", "D627N", "D631N", "D632N", "D654N", "D662N", "D664N", "D703N", "D712N", "D723N", "D731N", "D732N", "D734N", "D743N", "D754N", "D023I", "D025I", "D026I", "D031I", "D032I", "D043I", "D047I", "D051I", "D054I", "D065I", "D071I", "D072I", "D073I", "D074I", "D114I", "D115I", "D116I", "D125I", "D131I", "D132I", "D134I", "D143I", "D152I", "D155I", "D156I", "D162I", "D165I", "D172I", "D174I", "D205I", "D223I", "D226I", "D243I", "D244I", "D245I", "D251I", "D261I", "D263I", "D265I", "D271I", "D306I", "D311I", "D315I", "D331I", "D343I", "D346I", "D351I", "D364I", "D365I", "D371I", "D411I", "D412I", "D413I", "D423I", "D431I", "D432I", "D445I", "D464I", "D465I", "D466I", "D503I", "D506I", "D516I", "D532I", "D546I", "D565I", "D606I", "D612I", "D624I", "D627I", "D631I", "D632I", "D654I", "D662I", "D664I", "D703I", "D712I", "D723I", "D731I", "D732I", "D734I", "D743I", "D754I"})
+        Me.Column亚音频解码.Name = "Column亚音频解码"
+        Me.Column亚音频解码.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        '
+        'Column亚音频编码
+        '
+        Me.Column亚音频编码.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.Column亚音频编码.DisplayStyle = System.Windows.Forms.DataGridViewComboBoxDisplayStyle.Nothing
+        resources.ApplyResources(Me.Column亚音频编码, "Column亚音频编码")
+    End Sub
+
 End Class
