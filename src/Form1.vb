@@ -82,7 +82,6 @@ Public Class Form1
         Next
         DataGridView2.Rows.Add(DTMF_ROWS)
         SelectFirstItems(Me)
-        ComboBox_侧键配置选择_SelectedIndexChanged(Nothing, Nothing)
         ShowFrequencyRange()
 
         m_Settings = BuildTable(ADDR_SETTINGS, TabPage2, TabPage9, TabPage10, TabPage8, GroupBoxDTMF)
