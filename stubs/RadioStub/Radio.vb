@@ -86,7 +86,7 @@ Module Radio
                 End If
                 Return "ERR"
             Case "T"
-                Return If(DebugMode, "OK", "ERR")
+                Return "OK"
             Case "X"
                 DebugMode = False
                 Return "OK"
