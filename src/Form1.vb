@@ -11,7 +11,7 @@ Public Class Form1
     Friend Const ADDR_SETTINGS As Integer = &H40
     Friend Const ADDR_DTMF As Integer = &H400
     Friend Const ADDR_CHANNELS As Integer = &H600
-    Friend Const ADDR_CALIBRATION As Integer = &H8000
+    Friend Const ADDR_CALIBRATION As Integer = &H9000
     Friend Const IDENTITY_LENGTH As Integer = 16
     Friend Const DATE_LENGTH As Integer = 8
     Friend Const PASSWORD_LENGTH As Integer = 8

@@ -24,6 +24,30 @@ Public Class RadioTests
     End Sub
 
     <Fact>
+    Public Sub TheMostChannelsFitBelowTheCalibration()
+        Try
+            Using f As New JALRADOR.Form1()
+                f.Show()
+                f.NumericUpDown_信道总数.Value = f.NumericUpDown_信道总数.Maximum
+                f.SaveConfig(JALRADOR.Form1.ConfigPath())
+            End Using
+            Using radio As New StandInRadio(True), a As JALRADOR.Form1 = radio.NewForm(), b As JALRADOR.Form1 = radio.NewForm()
+                Assert.Null(a.EnterDebug(""))
+                a.NumericUpDownHP_HF.Value = 123
+                Assert.Null(a.WriteCalibration())
+                a.DataGridView1.Rows(a.DataGridView1.Rows.Count - 1).Cells(a.Column接收频率.Index).Value = "462.55000"
+                Assert.Null(a.WriteRadio())
+                Assert.Null(b.ReadRadio())
+                Assert.Equal("462.55000", b.DataGridView1.Rows(b.DataGridView1.Rows.Count - 1).Cells(b.Column接收频率.Index).Value)
+                Assert.Null(b.ReadCalibration())
+                Assert.Equal(123D, b.NumericUpDownHP_HF.Value)
+            End Using
+        Finally
+            IO.File.Delete(JALRADOR.Form1.ConfigPath())
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub WritePasswordGuardsTheRadio()
         Using radio As New StandInRadio(True), a As JALRADOR.Form1 = radio.NewForm(), b As JALRADOR.Form1 = radio.NewForm()
             a.TextBox写频新密码.Text = "1234"

@@ -11,7 +11,7 @@ Module Radio
     Const ADDR_SERIAL As Integer = &H20
     Const ADDR_PASSWORD As Integer = &H38
     Const PASSWORD_LENGTH As Integer = 8
-    Const ADDR_CALIBRATION As Integer = &H8000
+    Const ADDR_CALIBRATION As Integer = &H9000
     Const MAX_COUNT As Integer = &H40
 
     ReadOnly Memory(&HFFFF) As Byte
