@@ -463,7 +463,7 @@ Public Class Form1
                               End If
                               Dim image() As Byte = FormToImage()
                               Array.Copy(identity, image, ADDR_DATE)
-                              PutText(image, ADDR_DATE, DATE_LENGTH, Date.Today.ToString("yyyyMMdd"))
+                              PutText(image, ADDR_DATE, DATE_LENGTH, Date.Today.ToString("yyyyMMdd", Invariant))
                               WriteBytes(ADDR_DATE, image, ADDR_DATE, ADDR_SETTINGS - ADDR_DATE, "写频")
                               WriteBytes(ADDR_SETTINGS, image, ADDR_SETTINGS, image.Length - ADDR_SETTINGS, "写频")
                               m_Image = image

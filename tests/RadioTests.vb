@@ -8,7 +8,13 @@ Public Class RadioTests
             a.DataGridView1.Rows(0).Cells(a.Column接收频率.Index).Value = "462.55000"
             a.DataGridView1.Rows(0).Cells(a.Column扫描添加.Index).Value = "添加"
             a.DataGridView2.Rows(15).Cells(1).Value = "0123456789ABCD*#"
-            Assert.Null(a.WriteRadio())
+            Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("th-TH")
+            Try
+                Assert.Null(a.WriteRadio())
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
 
             Assert.Null(b.ReadRadio())
             Assert.Equal(7, b.ComboBox超时禁发.SelectedIndex)
@@ -16,7 +22,7 @@ Public Class RadioTests
             Assert.Equal("462.55000", b.DataGridView1.Rows(0).Cells(b.Column发射频率.Index).Value)
             Assert.Equal("添加", b.DataGridView1.Rows(0).Cells(b.Column扫描添加.Index).Value)
             Assert.Equal("0123456789ABCD*#", b.DataGridView2.Rows(15).Cells(1).Value)
-            Assert.Equal(Date.Today.ToString("yyyyMMdd"), b.TextBox最后编程日期.Text)
+            Assert.Equal(Date.Today.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture), b.TextBox最后编程日期.Text)
             Assert.Equal("SN-TEST", b.TextBox14.Text)
             Assert.Equal("SN-TEST", b.ToolStripStatusLabel序列号.Text)
             Assert.False(b.SerialPort1.IsOpen)
