@@ -187,6 +187,8 @@ Public Class Form1
     End Sub
 
     Friend Function FormToImage() As Byte()
+        DataGridView1.EndEdit()
+        DataGridView2.EndEdit()
         Dim image() As Byte = Enumerable.Repeat(CByte(&HFF), ImageLength()).ToArray()
         Array.Copy(m_Image, image, ADDR_SETTINGS)
         ControlsToBytes(m_Settings, image, 0)

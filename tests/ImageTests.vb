@@ -19,6 +19,10 @@ Public Class ImageTests
             f.DataGridView1.Rows(2).Cells(f.Column信道名称.Index).Value = "频道三"
             f.DataGridView2.Rows(4).Cells(0).Value = "队长"
             f.DataGridView2.Rows(4).Cells(1).Value = "12A*#"
+            f.TabControl嵌入信息.SelectedTab = f.TabPage1
+            f.DataGridView1.CurrentCell = f.DataGridView1.Rows(5).Cells(f.Column接收频率.Index)
+            f.DataGridView1.BeginEdit(True)
+            f.DataGridView1.EditingControl.Text = "462.55"
             f.SaveImageFile(path)
 
             f.新建NToolStripMenuItem.PerformClick()
@@ -36,6 +40,7 @@ Public Class ImageTests
             Assert.Equal("D754I", Cell(f, 2, f.Column信令))
             Assert.Equal("频道三", Cell(f, 2, f.Column信道名称))
             Assert.Null(Cell(f, 3, f.Column接收频率))
+            Assert.Equal("462.55000", Cell(f, 5, f.Column接收频率))
             Assert.Equal("队长", f.DataGridView2.Rows(4).Cells(0).Value)
             Assert.Equal("12A*#", f.DataGridView2.Rows(4).Cells(1).Value)
         End Using
