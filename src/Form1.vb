@@ -681,8 +681,9 @@ Public Class Form1
     ' Side keys: each key offers its own list; the image stores the function's code
     '---------------------------------------------------------------------------
     Private Function ComboCode(ByVal cb As ComboBox) As Integer
-        If cb.SelectedIndex < 0 OrElse Not m_KeyLists.ContainsKey(cb) Then Return cb.SelectedIndex
-        Return m_KeyLists(cb)(cb.SelectedIndex)
+        Dim index As Integer = If(cb.DropDownStyle = ComboBoxStyle.DropDownList, cb.SelectedIndex, cb.FindStringExact(cb.Text))
+        If index < 0 OrElse Not m_KeyLists.ContainsKey(cb) Then Return index
+        Return m_KeyLists(cb)(index)
     End Function
 
     Private Sub SetComboCode(ByVal cb As ComboBox, ByVal code As Integer)

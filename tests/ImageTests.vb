@@ -12,7 +12,9 @@ Public Class ImageTests
             f.ComboBox静噪等级.SelectedIndex = 5
             f.CheckBox按键音.Checked = False
             f.TextBox对讲机名称.Text = "对讲机A"
-            f.ComboBoxIntervalTimer.SelectedIndex = 78
+            'Typed into the combo's edit box (Mono keeps it in textbox_ctrl): the list's selection stays behind.
+            Dim typed As TextBox = CType(GetType(ComboBox).GetField("textbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f.ComboBoxIntervalTimer), TextBox)
+            typed.Text = f.ComboBoxIntervalTimer.Items(78).ToString()
             f.DataGridView1.Rows(2).Cells(f.Column接收频率.Index).Value = "435.12500"
             f.DataGridView1.Rows(2).Cells(f.Column发射频率.Index).Value = "440.00000"
             f.DataGridView1.Rows(2).Cells(f.Column信令.Index).Value = "D754I"
