@@ -692,7 +692,7 @@ Public Class Form1
     End Sub
 
     Private Sub FillKeyCombo(ByVal cb As ComboBox)
-        Dim code As Integer = If(cb.SelectedIndex < 0, -1, ComboCode(cb))
+        Dim code As Integer = ComboCode(cb)
         cb.Items.Clear()
         For Each c As Integer In m_KeyLists(cb)
             cb.Items.Add(m_KeyFunctions(c))
